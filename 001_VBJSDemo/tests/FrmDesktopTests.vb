@@ -7,17 +7,24 @@ Public Class FrmDesktopTests
     Private Const NotOpen As Integer = 2
     Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Private ReadOnly form As FrmDesktop
+    ' What the form's event handlers threw: Windows Forms hands it to Application.ThreadException.
+    Private ReadOnly errors As New List(Of Exception)
+    Private ReadOnly onError As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception)
 
     Public Sub New()
         Directory.CreateDirectory(dir)
         Environment.SetEnvironmentVariable("PIEHID_DIR", dir)
+        AddHandler Application.ThreadException, onError
         form = New FrmDesktop
         form.Show()
     End Sub
 
+    ' Closing also runs FrmDesktop_Closed, with nothing selected where the test selected nothing.
     Public Sub Dispose() Implements IDisposable.Dispose
         form.Close()
+        RemoveHandler Application.ThreadException, onError
         Directory.Delete(dir, True)
+        Assert.Empty(errors)
     End Sub
 
     Private Sub Plug(ByVal handle As Integer, ByVal device As String, ByVal report As String)
