@@ -163,8 +163,13 @@ Friend Class FrmDesktop
 		OutputBuffer(4) = 0
 		OutputBuffer(5) = 0
 		OutputBuffer(6) = 0
-		' CByte throws if the text is not a number from 0 to 255.
-		OutputBuffer(7) = CByte(Text1.Text)
+		' CByte throws if the text is not a number from 0 to 255: then nothing is written.
+		Try
+			OutputBuffer(7) = CByte(Text1.Text)
+		Catch
+			MsgBox("The unit ID must be a number from 0 to 255.")
+			Exit Sub
+		End Try
 		OutputBuffer(8) = &H10 '16
 		Result = WriteData(deviceID, OutputBuffer(0))
 		

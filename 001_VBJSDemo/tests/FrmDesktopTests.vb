@@ -106,9 +106,26 @@ Public Class FrmDesktopTests
 
     <Fact>
     Public Sub SetUnitId_WritesTheNumberTyped()
-        PlugAndSelect(1, "00")
+        PlugAndSelect(1, "00 00 00 00 00 00 00 00 00 00 00 00")
         form.Text1.Text = "42"
         form.Command6.PerformClick()
+        Assert.Equal({"00 89 89 00 00 00 00 2A 10"}, Written(1))
+
+        ' Text that is not a number from 0 to 255 is refused with a message, and nothing is written.
+        Dim messages = 0
+        Using closer As New Timer With {.Interval = 10, .Enabled = True}
+            AddHandler closer.Tick, Sub()
+                                        For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                            messages += 1
+                                            dialog.Close()
+                                        Next
+                                    End Sub
+            For Each typed In {"", "abc", "256"}
+                form.Text1.Text = typed
+                form.Command6.PerformClick()
+            Next
+        End Using
+        Assert.Equal(3, messages)
         Assert.Equal({"00 89 89 00 00 00 00 2A 10"}, Written(1))
     End Sub
 
