@@ -514,7 +514,7 @@ namespace AxVelriLin
                 // absorbs it, cookie stays null and no device events reach the handlers below.
                 cookie = new AxHost.ConnectionPointCookie(this.ocx, eventMulticaster, typeof(VelriLin.__xkeys));
             }
-            catch (Exception ex)
+            catch (Exception)
             {
             }
 
@@ -527,7 +527,7 @@ namespace AxVelriLin
                 // by the catch, so detaching never propagates an error.
                 cookie.Disconnect();
             }
-            catch (Exception ex)
+            catch (Exception)
             {
             }
         }
@@ -540,7 +540,7 @@ namespace AxVelriLin
                 // InvalidActiveXStateException from whichever member is used first.
                 ocx = (VelriLin._xkeys)this.GetOcx();
             }
-            catch (Exception ex)
+            catch (Exception)
             {
             }
         }
@@ -552,7 +552,7 @@ namespace AxVelriLin
 		{
             if ((Unplug != null))
 			{
-				Unplug(sender, (System.EventArgs)e);
+				Unplug(sender, e);
 			}				
 		}
 
@@ -560,7 +560,7 @@ namespace AxVelriLin
 		{
             if ((ProgSwitchChange != null))
 			{
-				ProgSwitchChange(sender, (__xkeys_ProgSwitchChangeEvent)e);
+				ProgSwitchChange(sender, e);
 			}				
 		}
 
@@ -568,7 +568,7 @@ namespace AxVelriLin
 		{
             if ((SwiperError != null))
 			{
-				SwiperError(sender, (System.EventArgs)e);
+				SwiperError(sender, e);
 			}				
 		}
 
@@ -576,7 +576,7 @@ namespace AxVelriLin
 		{
             if ((Swiper != null))
 			{
-				Swiper(sender, (__xkeys_SwiperEvent)e);
+				Swiper(sender, e);
 			}				
 		}
 
@@ -584,7 +584,7 @@ namespace AxVelriLin
 		{
             if ((JoystickChange != null))
 			{
-				JoystickChange(sender, (__xkeys_JoystickChangeEvent)e);
+				JoystickChange(sender, e);
 			}				
 		}
 
@@ -592,7 +592,7 @@ namespace AxVelriLin
 		{
             if ((JogChange != null))
 			{
-				JogChange(sender, (__xkeys_JogChangeEvent)e);
+				JogChange(sender, e);
 			}				
 		}
 
@@ -600,7 +600,7 @@ namespace AxVelriLin
 		{
             if ((ShuttleChange != null))
 			{
-				ShuttleChange(sender, (__xkeys_ShuttleChangeEvent)e);
+				ShuttleChange(sender, e);
 			}				
 		}
 
@@ -608,7 +608,7 @@ namespace AxVelriLin
 		{
             if ((ButtonChange != null))
 			{
-				ButtonChange(sender, (__xkeys_ButtonChangeEvent)e);
+				ButtonChange(sender, e);
 			}				
 		}
 
@@ -764,52 +764,44 @@ namespace AxVelriLin
 		
 		public virtual void Unplug()
 		{
-			EventArgs e = new EventArgs();
 			// The sender passed on is the Axxkeys wrapper, not the underlying COM object, so
 			// handlers can cast sender to Axxkeys.
-			this.parent.RaiseOnUnplug(parent, e);
+			this.parent.RaiseOnUnplug(parent, new EventArgs());
 		}
 		
 		public virtual void ProgSwitchChange(short state)
 		{
-			__xkeys_ProgSwitchChangeEvent e = new __xkeys_ProgSwitchChangeEvent(state);
-			this.parent.RaiseOnProgSwitchChange(parent, e);
+			this.parent.RaiseOnProgSwitchChange(parent, new __xkeys_ProgSwitchChangeEvent(state));
 		}
 		
 		public virtual void SwiperError()
 		{
-			EventArgs e = new EventArgs();
-			this.parent.RaiseOnSwiperError(parent, e);
+			this.parent.RaiseOnSwiperError(parent, new EventArgs());
 		}
 		
 		public virtual void Swiper(string data)
 		{
-			__xkeys_SwiperEvent e = new __xkeys_SwiperEvent(data);
-			this.parent.RaiseOnSwiper(parent, e);
+			this.parent.RaiseOnSwiper(parent, new __xkeys_SwiperEvent(data));
 		}
 		
 		public virtual void JoystickChange(short x, short y, short z)
 		{
-			__xkeys_JoystickChangeEvent e = new __xkeys_JoystickChangeEvent(x, y, z);
-			this.parent.RaiseOnJoystickChange(parent, e);
+			this.parent.RaiseOnJoystickChange(parent, new __xkeys_JoystickChangeEvent(x, y, z));
 		}
 		
 		public virtual void JogChange(short delta, short value)
 		{
-			__xkeys_JogChangeEvent e = new __xkeys_JogChangeEvent(delta, value);
-			this.parent.RaiseOnJogChange(parent, e);
+			this.parent.RaiseOnJogChange(parent, new __xkeys_JogChangeEvent(delta, value));
 		}
 		
 		public virtual void ShuttleChange(short segment)
 		{
-			__xkeys_ShuttleChangeEvent e = new __xkeys_ShuttleChangeEvent(segment);
-			this.parent.RaiseOnShuttleChange(parent, e);
+			this.parent.RaiseOnShuttleChange(parent, new __xkeys_ShuttleChangeEvent(segment));
 		}
 		
 		public virtual void ButtonChange(short index, short state)
 		{
-			__xkeys_ButtonChangeEvent e = new __xkeys_ButtonChangeEvent(index, state);
-			this.parent.RaiseOnButtonChange(parent, e);
+			this.parent.RaiseOnButtonChange(parent, new __xkeys_ButtonChangeEvent(index, state));
 		}
 	}
 }
