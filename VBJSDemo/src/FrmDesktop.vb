@@ -188,7 +188,7 @@ Friend Class FrmDesktop
 			CloseInterface(deviceID)
 		End If
 
-        ListString = GetItemString((DeviceList), DeviceList.SelectedIndex)
+        ListString = GetItemString(DeviceList, DeviceList.SelectedIndex)
         ' This depends on the list text built in CmdEnumerate_Click. Val skips the spaces after
         ' "#" that Str adds, and an entry without "#" yields device 0.
         Pos = InStr(ListString, "#") + 2
@@ -212,12 +212,8 @@ Friend Class FrmDesktop
 	End Sub
 	
 	Private Sub FrmDesktop_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		Dim sPath As Object
-		
 		'Change to the current path so the HID dll can be found if it is local
-		sPath = GetPath
-		' This lets the HID DLL be found in the program's folder.
-		ChDir(sPath)
+		ChDir(GetPath)
 		
 		
 	End Sub
@@ -239,7 +235,7 @@ Friend Class FrmDesktop
 	
 	Private Sub DisplayJSData(ByRef Data() As Byte)
 		Dim LineToPrint As String
-		Dim i, X, Y As Object
+		Dim i, Y As Object
 		Dim Shape As Short
 		
 		
@@ -276,7 +272,7 @@ Friend Class FrmDesktop
 	
 	Private Sub FrmDesktop_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Closed
 		'Close the interface.
-		If GetItemString((DeviceList), DeviceList.SelectedIndex) <> "Device Disconnected" Then
+		If GetItemString(DeviceList, DeviceList.SelectedIndex) <> "Device Disconnected" Then
 			CloseInterface(deviceID)
 		End If
 	End Sub
