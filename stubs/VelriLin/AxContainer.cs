@@ -10,9 +10,9 @@ namespace VelriLin
     {
         public static void Site(AxHost wrapper, object control)
         {
-            const BindingFlags instance = BindingFlags.Instance | BindingFlags.NonPublic;
-            typeof(AxHost).GetField("instance", instance).SetValue(wrapper, control);
-            typeof(AxHost).GetMethod("AttachInterfaces", instance).Invoke(wrapper, null);
+            const BindingFlags nonPublicInstance = BindingFlags.Instance | BindingFlags.NonPublic;
+            typeof(AxHost).GetField("instance", nonPublicInstance).SetValue(wrapper, control);
+            typeof(AxHost).GetMethod("AttachInterfaces", nonPublicInstance).Invoke(wrapper, null);
         }
     }
 }
